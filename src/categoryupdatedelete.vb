@@ -1,0 +1,84 @@
+Imports System.Data.SqlClient
+
+
+Public Class categoryupdatedelete
+    Dim con As New SqlConnection("Data Source=db-server.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim storagebox As String
+    Private Sub Guna2CirclePictureBox1_Click(sender As Object, e As EventArgs) Handles Guna2CirclePictureBox1.Click
+        Me.Close()
+    End Sub
+    Sub updateCategory()
+        Try
+            Dim query As String = "update cattbl set catName = @updatename where catName=@inputname"
+            Dim cmd As SqlCommand = New SqlCommand(query, con)
+            cmd.Parameters.AddWithValue("@updatename", update_delete_txtbox.Text)
+            cmd.Parameters.AddWithValue("@inputname", storagebox)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+            ' Shown even when no row matched; the affected-row count is ignored.
+            MsgBox("Successfully Updated: ")
+        Catch ex As Exception
+            ' Open or ExecuteNonQuery may throw, so the shared connection is closed here too so
+            ' the next call can open it again.
+            con.Close()
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Sub deleteCategory()
+        Try
+            Dim query As String = "delete from cattbl where catName = @name"
+            Dim cmd As SqlCommand = New SqlCommand(query, con)
+            ' Matches on the current textbox text, not storagebox, so whatever name is in the box
+            ' when Delete is pressed decides which row is removed.
+            cmd.Parameters.AddWithValue("@name", update_delete_txtbox.Text)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+
+        Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Guna2Button1_Click(sender As Object, e As EventArgs) Handles Guna2Button1.Click
+        If MessageBox.Show("Do You Want To Update?", "confirm",
+        MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
+            updateCategory()
+            managecategory.loadCatData()
+
+
+            update_delete_txtbox.Clear()
+            ManageProduct.searchProduct()
+            manageorder.fetchCat()
+            manageorder.showorderAsDate()
+
+
+        End If
+    End Sub
+
+    Private Sub categoryupdatedelete_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Captures the name the form opened with. updateCategory matches on this value, so later
+        ' edits to the textbox only set the new name.
+        storagebox = update_delete_txtbox.Text
+
+    End Sub
+
+    Private Sub Guna2Button2_Click(sender As Object, e As EventArgs) Handles Guna2Button2.Click
+        If MessageBox.Show("Do You Want To Delete?", "confirm",
+        MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
+            deleteCategory()
+            managecategory.loadCatData()
+
+            update_delete_txtbox.Clear()
+
+            ManageProduct.searchProduct()
+
+            dashboard.countCategory()
+            dashboard.countProduct()
+            dashboard.countbill()
+            manageorder.fetchCat()
+        End If
+    End Sub
+End Class
