@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class Chart
-    Dim con As New SqlConnection("Data Source=db-server.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
 
     Private Sub testchart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting the date fires ValueChanged, which draws the first chart.

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Public Class Form1
 
-    Dim con As New SqlConnection("Data Source=sqlserver.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
 
 
     ''' <summary>

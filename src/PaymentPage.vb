@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Public Class PaymentPage
-    Dim con As New SqlConnection("Data Source=dbhost.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
     Dim org_amount_var As Integer
     Private Sub Guna2CirclePictureBox1_Click(sender As Object, e As EventArgs) Handles Guna2CirclePictureBox1.Click
         Me.Close()

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class addproduct
-    Dim con As New SqlConnection("Data Source=sqlhost.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
 
     Sub reset()
         pname_txt.Clear()

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 
 Public Class categoryupdatedelete
-    Dim con As New SqlConnection("Data Source=db-server.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
     Dim storagebox As String
     Private Sub Guna2CirclePictureBox1_Click(sender As Object, e As EventArgs) Handles Guna2CirclePictureBox1.Click
         Me.Close()

@@ -5,7 +5,7 @@ Public Class dashboard
     ''' All three counts share this one connection, so each must close it before the next one opens
     ''' it, because Open on a connection that is already open throws.
     ''' </summary>
-    Dim con As New SqlConnection("Data Source=dbserver.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
     ''' <summary>
     ''' Only the clicked menu button is drawn white with its highlighted icon, and every other menu
     ''' button is reset. A new menu button must therefore be added to all three handlers.

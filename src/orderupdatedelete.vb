@@ -5,7 +5,7 @@ Public Class orderupdatedelete
     ''' Every method shares this one connection, so each must leave it closed; Open on an already
     ''' open connection throws.
     ''' </summary>
-    Dim con As New SqlConnection("Data Source=sqlhost.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
     Dim customerEmail_var As String
     Dim orderProduct_var As String
 

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Public Class productupdatedelete
-    Dim con As New SqlConnection("Data Source=sqlhost.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
 
     Dim storage As String
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Public Class table
 
-    Dim con As New SqlConnection("Data Source=db-server.example;Initial Catalog=cafedb;Integrated Security=True")
+    Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
     Dim x As Integer = 0
     ''' <summary>
     ''' y is a field never reset here, so a second call lays new tiles below the earlier ones.

@@ -42,6 +42,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=localhost;Initial Catalog=cafedb;User ID=cafe;Password=cafe")>
+        Public ReadOnly Property cafedbConnectionString() As String
+            Get
+                Return CType(Me("cafedbConnectionString"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
