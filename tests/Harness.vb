@@ -103,13 +103,13 @@ Public Module Dialogs
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly handlers As New Queue(Of Action(Of Form))
     Private ReadOnly seen As New HashSet(Of Form)
-    Private WithEvents timer As Timer
+    Private WithEvents timer As System.Windows.Forms.Timer
 
     Sub Start()
         Messages.Clear()
         handlers.Clear()
         seen.Clear()
-        If timer Is Nothing Then timer = New Timer With {.Interval = 50, .Enabled = True}
+        If timer Is Nothing Then timer = New System.Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
     End Sub
 
     ''' <summary>The next modal form that opens is handed to this handler.</summary>
