@@ -45,7 +45,6 @@ Namespace My
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=localhost;Initial Catalog=cafedb;User ID=cafe;Password=cafe")>
         Public ReadOnly Property cafedbConnectionString() As String
             Get
