@@ -141,7 +141,10 @@ Public Class LoginTests
                    main.Show()
                    Db.Exec("update employee set login = 0")
                    Dim opened As Boolean
-                   Dialogs.OnNext(Of login)(Sub(f) opened = True : f.Close())
+                   Dialogs.OnNext(Of login)(Sub(f)
+                                                opened = True
+                                                f.Close()
+                                            End Sub)
                    main.sign_out_btn.PerformClick()
                    Assert.True(opened)
                End Sub)
