@@ -207,9 +207,9 @@ Public Class Form1
 
 
             Me.Hide()
-            ' PerformClick runs login_btn_Click, so ShowDialog blocks here until the login dialog
-            ' closes.
-            login_btn.PerformClick()
+            ' login_btn.PerformClick did nothing here: a button on a hidden form cannot be clicked.
+            ' ShowDialog blocks here until the login dialog closes.
+            login.ShowDialog()
 
         Else
             topic_label.Visible = True
