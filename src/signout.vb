@@ -5,8 +5,9 @@ Public Class signout
     End Sub
 
     ''' <summary>
-    ''' signoutprocedure clears the login flag and opens the login dialog modally; this dialog is
-    ''' hidden first so it does not stay behind that dialog, and closed once it returns.
+    ''' signoutprocedure clears the login flag and opens the login dialog modally while this one is
+    ''' still open, so it is hidden first and closed once the next log-in returns; left open, it
+    ''' came back over the main form with a blank name.
     ''' </summary>
     Private Sub logout_btn_Click(sender As Object, e As EventArgs) Handles logout_btn.Click
         Me.Hide()
