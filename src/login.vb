@@ -43,6 +43,8 @@ Public Class login
             con.Close()
             ' The dialog is reused at the next log-in, so the code does not stay in it.
             code_txtbox.Clear()
+            ' Form1_Load names the employee only at the start; a log-in after a log-out does it here.
+            updateActiveEmployeeName()
             Form1.visibility()
         Catch ex As Exception
             con.Close()

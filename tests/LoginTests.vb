@@ -104,6 +104,8 @@ Public Class LoginTests
                    Assert.Equal(0, flagWhenOpened)
                    Assert.Equal(1, LoggedIn())
                    Assert.True(main.Visible)
+                   Assert.Equal(Db.Scalar("select empName from employee where empEmail = @p0", Employee.Email),
+                                MyProject.Forms.signout.name_label.Text)
                End Sub)
     End Sub
 
