@@ -6,11 +6,12 @@ Public Class signout
 
     ''' <summary>
     ''' signoutprocedure clears the login flag and opens the login dialog modally while this one is
-    ''' still open, so it is hidden first, which also ends its ShowDialog once the click returns;
-    ''' left open, it came back over the main form with a blank name after the next log-in.
+    ''' still open, so it is hidden first and closed once the next log-in returns. Left open, it came
+    ''' back over the main form with a blank name; only hidden, it kept the main form disabled.
     ''' </summary>
     Private Sub logout_btn_Click(sender As Object, e As EventArgs) Handles logout_btn.Click
         Me.Hide()
         Form1.signoutprocedure()
+        Me.Close()
     End Sub
 End Class
