@@ -52,13 +52,11 @@ Partial Class ManageProduct
         '
         'search_txt
         '
-        Me.search_txt.BorderRadius = 10
         Me.search_txt.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.search_txt.DefaultText = ""
         Me.search_txt.Font = New System.Drawing.Font("Segoe UI", 11.0!)
         Me.search_txt.Location = New System.Drawing.Point(40, 110)
         Me.search_txt.Name = "search_txt"
-        Me.search_txt.IconLeft = My.Resources.Resources.icons8_search_50
         Me.search_txt.PlaceholderText = "Search Product by Name"
         Me.search_txt.Size = New System.Drawing.Size(900, 60)
         Me.search_txt.TabIndex = 1
@@ -89,18 +87,12 @@ Partial Class ManageProduct
         '
         'Guna2DataGridView1
         '
-        Me.Guna2DataGridView1.AllowUserToAddRows = False
-        Me.Guna2DataGridView1.AllowUserToDeleteRows = False
-        Me.Guna2DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.Guna2DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.Guna2DataGridView1.ColumnHeadersHeight = 50
         Me.Guna2DataGridView1.Font = New System.Drawing.Font("Segoe UI", 11.0!)
         Me.Guna2DataGridView1.Location = New System.Drawing.Point(40, 235)
-        Me.Guna2DataGridView1.MultiSelect = False
         Me.Guna2DataGridView1.Name = "Guna2DataGridView1"
-        Me.Guna2DataGridView1.ReadOnly = True
-        Me.Guna2DataGridView1.RowHeadersVisible = False
         Me.Guna2DataGridView1.RowTemplate.Height = 40
-        Me.Guna2DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.Guna2DataGridView1.Size = New System.Drawing.Size(1508, 710)
         Me.Guna2DataGridView1.TabIndex = 3
         '

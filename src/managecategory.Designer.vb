@@ -52,7 +52,6 @@ Partial Class managecategory
         '
         'cat_name_txt
         '
-        Me.cat_name_txt.BorderRadius = 10
         Me.cat_name_txt.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.cat_name_txt.DefaultText = ""
         Me.cat_name_txt.Font = New System.Drawing.Font("Segoe UI", 11.0!)
@@ -88,18 +87,12 @@ Partial Class managecategory
         '
         'Guna2DataGridView1
         '
-        Me.Guna2DataGridView1.AllowUserToAddRows = False
-        Me.Guna2DataGridView1.AllowUserToDeleteRows = False
-        Me.Guna2DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.Guna2DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.Guna2DataGridView1.ColumnHeadersHeight = 50
         Me.Guna2DataGridView1.Font = New System.Drawing.Font("Segoe UI", 11.0!)
         Me.Guna2DataGridView1.Location = New System.Drawing.Point(40, 235)
-        Me.Guna2DataGridView1.MultiSelect = False
         Me.Guna2DataGridView1.Name = "Guna2DataGridView1"
-        Me.Guna2DataGridView1.ReadOnly = True
-        Me.Guna2DataGridView1.RowHeadersVisible = False
         Me.Guna2DataGridView1.RowTemplate.Height = 40
-        Me.Guna2DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.Guna2DataGridView1.Size = New System.Drawing.Size(1508, 710)
         Me.Guna2DataGridView1.TabIndex = 3
         '

@@ -172,7 +172,7 @@ Public Class CategoryProductTests
                                                  End Sub)
                    screen.add_product_btn.PerformClick()
                    Dim message As String = Assert.Single(Dialogs.Messages)
-                   Assert.NotEqual("successfully Added", message)
+                   Assert.StartsWith("Conversion failed", message)
                    Assert.Equal("Latte", name)
                    Assert.Equal(0, Db.Scalar("select count(*) from producttbl"))
                    Assert.Equal(0, screen.Guna2DataGridView1.Rows.Count)
