@@ -57,7 +57,7 @@ Public Class ManageProduct
             For Each row As DataRow In categories.Rows
                 dialog.add_product_combobox.Items.Add(row(0).ToString())
             Next
-            dialog.ShowDialog()
+            dialog.ShowDialog(ParentForm)
         End Using
     End Sub
 
@@ -72,7 +72,7 @@ Public Class ManageProduct
             dialog.pudName_txt.Text = row.Cells(0).Value.ToString()
             dialog.pudPrice_txt.Text = row.Cells(1).Value.ToString()
             dialog.pudDescription_txt.Text = row.Cells(3).Value.ToString()
-            dialog.ShowDialog()
+            dialog.ShowDialog(ParentForm)
         End Using
     End Sub
 

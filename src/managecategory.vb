@@ -68,7 +68,7 @@ Public Class managecategory
         If e.RowIndex < 0 Then Return
         Using dialog As New categoryupdatedelete
             dialog.update_delete_txtbox.Text = Guna2DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()
-            dialog.ShowDialog()
+            dialog.ShowDialog(ParentForm)
         End Using
     End Sub
 
