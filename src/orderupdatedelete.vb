@@ -367,8 +367,8 @@ Public Class orderupdatedelete
 
     ''' <summary>
     ''' updateCustomer must run before updateOrder, because updateOrder finds the customer by the
-    ''' new email. The table named in grid column 5 is freed first, then marked taken with the
-    ''' current time.
+    ''' new email. The old table, in grid column 5, is freed first; showorderAsDate then selects the
+    ''' same order's row again, whose column 5 now names the new table, marked taken with the time.
     ''' </summary>
     Private Sub update_btn_Click(sender As Object, e As EventArgs) Handles update_btn.Click
         updateCustomer()
