@@ -106,7 +106,6 @@ Partial Class manageorder
     Private Sub Box(panel As Control, box As Guna.UI2.WinForms.Guna2TextBox, caption As String, x As Integer)
         Place(panel, box, caption, x)
         box.FillColor = Light
-        box.BorderRadius = 8
         box.Size = New Size(280, 50)
     End Sub
 
@@ -114,7 +113,6 @@ Partial Class manageorder
         Place(panel, combo, caption, x)
         combo.DropDownStyle = ComboBoxStyle.DropDownList
         combo.FillColor = Light
-        combo.BorderRadius = 8
         combo.Size = New Size(250, 36)
     End Sub
 
