@@ -82,6 +82,8 @@ Partial Class manageorder
         Me.Guna2DataGridView1.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         Me.Guna2DataGridView1.Size = New Size(1562, 505)
         'manageorder
+        Me.AutoScaleDimensions = New SizeF(9.0!, 20.0!)
+        Me.AutoScaleMode = AutoScaleMode.Font
         Me.BackColor = Light
         Me.ClientSize = New Size(1588, 983)
         Me.Controls.Add(Me.Guna2DataGridView1)

@@ -10,15 +10,22 @@ Public Class manageorder
         Me.Close()
     End Sub
 
-    ''' <summary>Runs a query whose values are @a, @b, @c ... in the order given.</summary>
+    ''' <summary>
+    ''' Runs a query whose values are @a, @b, @c ... in the order given. On an error the message is
+    ''' shown and the table comes back empty, since other forms call the lists below outside a Try.
+    ''' </summary>
     Function getData(sql As String, ParamArray values() As Object) As DataTable
-        Dim cmd As New SqlCommand(sql, con)
-        For i = 0 To values.Length - 1
-            cmd.Parameters.AddWithValue("@" & ChrW(97 + i), If(values(i), DBNull.Value))
-        Next
         Dim table As New DataTable
-        Dim adapter As New SqlDataAdapter(cmd)
-        adapter.Fill(table)
+        Try
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@" & ChrW(97 + i), If(values(i), DBNull.Value))
+            Next
+            Dim adapter As New SqlDataAdapter(cmd)
+            adapter.Fill(table)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         Return table
     End Function
 
