@@ -7,7 +7,14 @@ Public Class PaymentPage
 
     End Sub
 
-    Sub pay()
+    Private Sub reset_btn_Click(sender As Object, e As EventArgs) Handles reset_btn.Click
+        ' discount_txt is read-only and keeps its default, so only the amount is cleared.
+        amount_txt.Clear()
+    End Sub
+
+    ' Returns True only when the payment went through; a refused payment shows the reason and
+    ' returns False, and the caller then changes nothing else.
+    Function pay() As Boolean
         Try
 
 
@@ -39,6 +46,7 @@ Public Class PaymentPage
                     insertpaytbl()
                     amount_txt.Clear()
                     discount_txt.Clear()
+                    Return True
                 Else
                     Throw New Exception("Full Amount Not Received")
                 End If
@@ -48,9 +56,9 @@ Public Class PaymentPage
 
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            Return False
         End Try
-    End Sub
+    End Function
 
     Sub insertpaytbl()
         Try
@@ -121,8 +129,7 @@ Public Class PaymentPage
         ' Cell 7 holds the paid flag, compared as its string form "True".
         If (showbill.Guna2DataGridView1.SelectedRows(0).Cells(7).Value.ToString = "True") Then
             MsgBox("Already paid")
-        Else
-            pay()
+        ElseIf pay() Then
             tableStatusUpdate()
             updateCustomerTableAfterPay()
             manageorder.Addtable()
