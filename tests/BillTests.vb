@@ -22,11 +22,17 @@ Public Class BillTests
         Return Db.Scalar("select custid from customertbl where custEmail = @p0", email)
     End Function
 
-    ''' <summary>Opens Show Bill from the menu and selects the bill of the given email.</summary>
-    Private Shared Function OpenBills(email As String) As showbill
+    ''' <summary>Opens Show Bill from the menu (or the dashboard) and selects the bill of the given email.</summary>
+    Private Shared Function OpenBills(email As String, Optional fromDashboard As Boolean = False) As showbill
         Db.LogIn()
-        MyProject.Forms.Form1.Show()
-        MyProject.Forms.Form1.sb_btn.PerformClick()
+        Dim main As Form1 = MyProject.Forms.Form1
+        main.Show()
+        If fromDashboard Then
+            main.db_btn.PerformClick()
+            MyProject.Forms.dashboard.Guna2Button3.PerformClick()
+        Else
+            main.sb_btn.PerformClick()
+        End If
         Dim bills As showbill = MyProject.Forms.showbill
         Dim grid = bills.Guna2DataGridView1
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(3).Value) = email).Cells(0)
@@ -45,13 +51,13 @@ Public Class BillTests
         bills.pay_btn.PerformClick()
     End Sub
 
-    Private Shared Function Unchanged(email As String, tbl As String) As Boolean
-        Return CInt(Db.Scalar("select count(*) from payment")) = 0 AndAlso
-            CInt(Db.Scalar("select count(*) from bill where payment = 0")) = 1 AndAlso
-            CInt(Db.Scalar("select count(*) from ordertbl where paycheck = 0 and payid is null")) = 1 AndAlso
-            CInt(Db.Scalar("select tableStatus from cafeTable where tableName = @p0", tbl)) = 1 AndAlso
-            CStr(Db.Scalar("select custtable from customertbl where custEmail = @p0", email)) = tbl
-    End Function
+    Private Shared Sub AssertUnpaid(email As String, tbl As String)
+        Assert.Equal(0, CInt(Db.Scalar("select count(*) from payment")))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from bill where payment = 0")))
+        Assert.Equal(1, CInt(Db.Scalar("select count(*) from ordertbl where paycheck = 0 and payid is null")))
+        Assert.Equal(1, CInt(Db.Scalar("select tableStatus from cafeTable where tableName = @p0", tbl)))
+        Assert.Equal(tbl, CStr(Db.Scalar("select custtable from customertbl where custEmail = @p0", email)))
+    End Sub
 
     <Fact>
     Public Sub PayingABillInFullFreesTheTableMarksOrdersAndBillPaidAndListsThePayment()
@@ -107,7 +113,7 @@ Public Class BillTests
 
                    Assert.Contains(Dialogs.Messages, Function(m) m.Contains(message) AndAlso m <> "successfully Received")
                    Assert.DoesNotContain("successfully Received", Dialogs.Messages)
-                   Assert.True(Unchanged("ann@x.com", tbl))
+                   AssertUnpaid("ann@x.com", tbl)
 
                    Pay(bills, amount, "500")
 
@@ -121,7 +127,7 @@ Public Class BillTests
     Public Sub APaidBillAnswersAlreadyPaid()
         Ui.Run(Sub()
                    Dim tbl As String = Seat("Ann", "ann@x.com", 500, paid:=True)
-                   Dim bills As showbill = OpenBills("ann@x.com")
+                   Dim bills As showbill = OpenBills("ann@x.com", fromDashboard:=True)
                    Pay(bills, "500")
                    Assert.Equal({"Already paid"}, Dialogs.Messages)
                    Assert.Equal(0, CInt(Db.Scalar("select count(*) from payment")))
