@@ -19,31 +19,13 @@ Public Class managecategory
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Inserts the typed name unless it is empty or already taken: the update/delete dialog matches
-    ''' categories by name, so a second row with the same name would be changed along with the first.
-    ''' </summary>
     Sub insertCategory()
-        Dim name As String = cat_name_txt.Text.Trim()
-        If name = "" Then
-            MsgBox("Enter a category name")
-            Return
-        End If
         Try
-            Dim check As New SqlCommand("select count(catName) from cattbl where catName = @name", con)
-            check.Parameters.AddWithValue("@name", name)
+            Dim cmd As New SqlCommand("insert into cattbl (catName) values (@name)", con)
+            cmd.Parameters.AddWithValue("@name", cat_name_txt.Text)
             con.Open()
-            Dim taken As Boolean = CInt(check.ExecuteScalar()) > 0
-            If Not taken Then
-                Dim cmd As New SqlCommand("insert into cattbl (catName) values (@name)", con)
-                cmd.Parameters.AddWithValue("@name", name)
-                cmd.ExecuteNonQuery()
-            End If
+            cmd.ExecuteNonQuery()
             con.Close()
-            If taken Then
-                MsgBox("Category already exists: " & name)
-                Return
-            End If
             cat_name_txt.Clear()
             MsgBox("Successfully Added")
         Catch ex As Exception

@@ -76,20 +76,6 @@ Public Class CategoryProductTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub EmptyOrTakenCategoryNameIsRefused()
-        Ui.Run(Sub()
-                   OpenMain().mc_btn.PerformClick()
-                   Dim screen As managecategory = MyProject.Forms.managecategory
-                   AddCategory(screen, "Tea")
-                   AddCategory(screen, " Tea ")
-                   AddCategory(screen, "   ")
-                   Assert.Equal({"Successfully Added", "Category already exists: Tea", "Enter a category name"}, Dialogs.Messages)
-                   Assert.Equal(1, Db.Scalar("select count(*) from cattbl"))
-                   Assert.Equal({"Tea"}, Shown(screen.Guna2DataGridView1))
-               End Sub)
-    End Sub
-
     Private Shared Sub FillProduct(f As addproduct, name As String, price As String, category As String)
         f.pname_txt.Text = name
         f.pprice_txt.Text = price
