@@ -276,10 +276,11 @@ Public Class orderupdatedelete
     Private Sub mo_reset_btn_Click(sender As Object, e As EventArgs) Handles mo_reset_btn.Click
 
         ' With several orders, only this product's rows go. With one or none, the customer record
-        ' is deleted instead.
+        ' is deleted instead, and the table they sat at is freed first.
         If countNoOrder() Then
             deleteOrder()
         Else
+            tableStatusUpdate()
             deleteCustomer()
         End If
         reset()

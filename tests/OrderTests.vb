@@ -131,6 +131,7 @@ Public Class OrderTests
                    Next
                    Assert.Equal({"successfully Deleted", "successfully Deleted"}, Dialogs.Messages.Where(Function(m) m.Contains("Deleted")))
                    Assert.Equal(0, CInt(Db.Scalar("select count(*) from customertbl where custEmail = 'ann@x.com'")))
+                   Assert.Equal(0, Status("T2"))
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from bill")))
                    Assert.Equal(1, CInt(Db.Scalar("select count(*) from ordertbl")))
                    Assert.Equal("1", board.no_of_bill_label.Text)
