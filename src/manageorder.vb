@@ -10,18 +10,23 @@ Public Class manageorder
         Me.Close()
     End Sub
 
+    ''' <summary>A command on the shared connection whose values are @a, @b, @c ... in the order given.</summary>
+    Function command(sql As String, values() As Object) As SqlCommand
+        Dim cmd As New SqlCommand(sql, con)
+        For i = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@" & ChrW(97 + i), If(values(i), DBNull.Value))
+        Next
+        Return cmd
+    End Function
+
     ''' <summary>
-    ''' Runs a query whose values are @a, @b, @c ... in the order given. On an error the message is
-    ''' shown and the table comes back empty, since other forms call the lists below outside a Try.
+    ''' Runs a query with values as in command. On an error the message is shown and the table
+    ''' comes back empty, since other forms call the lists below outside a Try.
     ''' </summary>
     Function getData(sql As String, ParamArray values() As Object) As DataTable
         Dim table As New DataTable
         Try
-            Dim cmd As New SqlCommand(sql, con)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@" & ChrW(97 + i), If(values(i), DBNull.Value))
-            Next
-            Dim adapter As New SqlDataAdapter(cmd)
+            Dim adapter As New SqlDataAdapter(command(sql, values))
             adapter.Fill(table)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -29,12 +34,9 @@ Public Class manageorder
         Return table
     End Function
 
-    ''' <summary>Runs a command with values as in getData.</summary>
+    ''' <summary>Runs a command with values as in command.</summary>
     Sub runSql(sql As String, ParamArray values() As Object)
-        Dim cmd As New SqlCommand(sql, con)
-        For i = 0 To values.Length - 1
-            cmd.Parameters.AddWithValue("@" & ChrW(97 + i), If(values(i), DBNull.Value))
-        Next
+        Dim cmd As SqlCommand = command(sql, values)
         con.Open()
         cmd.ExecuteNonQuery()
         con.Close()
