@@ -283,6 +283,7 @@ Public Class orderupdatedelete
             tableStatusUpdate()
             deleteCustomer()
         End If
+        updateBill()
         reset()
         showbill.loadCustomerForBill()
         manageorder.showorderAsDate()
@@ -351,16 +352,35 @@ Public Class orderupdatedelete
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Sets the customer's unpaid bill to the sum of their unpaid orders, after an order changes or
+    ''' goes. Column 1 of the selected grid row must hold the custid.
+    ''' </summary>
+    Sub updateBill()
+        Try
+            Dim sql As String = "update bill set totalAmount = (select coalesce(sum(total), 0) from ordertbl where custid = @a and paycheck = 0) where cid = @a and payment = 0"
+
+            Dim cmd As New SqlCommand(sql, con)
+            cmd.Parameters.AddWithValue("@a", manageorder.Guna2DataGridView1.SelectedRows(0).Cells(1).Value)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            con.Close()
+        End Try
+    End Sub
+
     Function checkPay() As Boolean
         Dim sql As String
-        sql = "select paycheck from ordertbl where product = @a"
+        sql = "select paycheck from ordertbl where orderid = @a"
 
         Dim cmd As New SqlCommand(sql, con)
-        cmd.Parameters.AddWithValue("@a", manageorder.Guna2DataGridView1.SelectedRows(0).Cells(8).Value)
+        cmd.Parameters.AddWithValue("@a", manageorder.Guna2DataGridView1.SelectedRows(0).Cells(0).Value)
         Dim adp As New SqlDataAdapter(cmd)
         Dim tbl As New DataTable
         adp.Fill(tbl)
-        ' Needs at least one row for the product; the first match decides the result.
+        ' The chosen order's own row (orderid in column 0) decides.
         Dim check As Boolean = tbl.Rows(0).Item(0)
         Return check
 
@@ -378,6 +398,7 @@ Public Class orderupdatedelete
         manageorder.showorderAsDate()
         updateOrder()
         tableStatusUpdateTo1()
+        updateBill()
         showbill.loadCustomerForBill()
         manageorder.Addtable()
     End Sub

@@ -108,6 +108,7 @@ Public Class OrderTests
                    Assert.Equal("T7", Db.Scalar("select custtable from customertbl where custEmail = 'bob@x.com'"))
                    Assert.Equal({1, 0, 1}, {Status("T2"), Status("T5"), Status("T7")})
                    Assert.Equal("T7 4", Cell(s, 1, 5) & " " & Cell(s, 1, 10))
+                   Assert.Equal({240, 200}, {CInt(Bill("ann@x.com")), CInt(Bill("bob@x.com"))})
                End Sub)
     End Sub
 
@@ -121,6 +122,7 @@ Public Class OrderTests
                    Dim board As dashboard = MyProject.Forms.dashboard
                    board.countbill()
                    Assert.Equal("2", board.no_of_bill_label.Text)
+                   Dim bills As New List(Of Object)
                    For Each product In {"Latte", "Tea"}
                        Dialogs.OnNext(Of orderupdatedelete)(Sub(f)
                                                                  f.mo_reset_btn.PerformClick()
@@ -128,7 +130,10 @@ Public Class OrderTests
                                                              End Sub)
                        Choose(s, 0)
                        Assert.Equal(0, CInt(Db.Scalar("select count(*) from ordertbl where product = @p0 and custid in (select custid from customertbl where custEmail = 'ann@x.com')", product)))
+                       bills.Add(Bill("ann@x.com"))
                    Next
+                   Assert.Equal(New Object() {50, Nothing}, bills.ToArray())
+                   Assert.Equal(150, CInt(Bill("bob@x.com")))
                    Assert.Equal({"successfully Deleted", "successfully Deleted"}, Dialogs.Messages.Where(Function(m) m.Contains("Deleted")))
                    Assert.Equal(0, CInt(Db.Scalar("select count(*) from customertbl where custEmail = 'ann@x.com'")))
                    Assert.Equal(0, Status("T2"))
@@ -140,19 +145,21 @@ Public Class OrderTests
     End Sub
 
     <Fact>
-    Public Sub APaidOrderIsNotOpenedForChange()
+    Public Sub APaidOrderIsNotOpenedForChangeButAnotherCustomersUnpaidOrderOfItsProductIs()
         Ui.Run(Sub()
                    Dim s As manageorder = Screen()
                    Take(s, "Ann", "ann@x.com", "T2", "Latte", "2")
                    Db.Exec("update ordertbl set paycheck = 1")
-                   Dim opened As New List(Of Form)
-                   Dialogs.OnNext(Of Form)(Sub(f)
-                                               opened.Add(f)
-                                               f.Close()
-                                           End Sub)
+                   Take(s, "Bob", "bob@x.com", "T5", "Latte", "1")
                    Choose(s, 0)
                    Assert.Contains("This order is already paid", Dialogs.Messages)
-                   Assert.Empty(opened.OfType(Of orderupdatedelete)())
+                   Dim opened As Form = Nothing
+                   Dialogs.OnNext(Of Form)(Sub(f)
+                                               opened = f
+                                               f.Close()
+                                           End Sub)
+                   Choose(s, 1)
+                   Assert.IsType(Of orderupdatedelete)(opened)
                End Sub)
     End Sub
 End Class
