@@ -196,7 +196,7 @@ Public Class Form1
 
 
     Sub visibility()
-        ' When nobody is logged in, the main form hides and the login dialog opens modally;
+        ' When nobody is logged in, the main form hides while the login dialog is open modally;
         ' otherwise the form shows and any open login form is closed.
         If checkLoginStatus() Then
             topic_label.Visible = True
@@ -208,8 +208,10 @@ Public Class Form1
 
             Me.Hide()
             ' login_btn.PerformClick did nothing here: a button on a hidden form cannot be clicked.
-            ' ShowDialog blocks here until the login dialog closes.
+            ' ShowDialog blocks here until the login dialog closes. Closed without a log-in, the
+            ' form shows again in its logged-out look, whose login_btn opens the dialog again.
             login.ShowDialog()
+            Me.Show()
 
         Else
             topic_label.Visible = True

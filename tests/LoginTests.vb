@@ -110,6 +110,21 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheLoginDialogAfterALogOutShowsTheMainFormLoggedOut()
+        Ui.Run(Sub()
+                   Db.LogIn()
+                   Dim main As Form1 = MyProject.Forms.Form1
+                   main.Show()
+                   Dialogs.Answer("Yes")
+                   Dialogs.OnNext(Of login)(Sub(f) Click(f.Guna2CirclePictureBox1))
+                   main.logout_btn.PerformClick()
+                   Assert.True(main.Visible)
+                   Assert.True(main.login_btn.Visible)
+                   Assert.Equal(0, LoggedIn())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmployeeButtonOpensSignoutNamingTheEmployeeAndItsLogOutWorks()
         Ui.Run(Sub()
                    Db.LogIn()
