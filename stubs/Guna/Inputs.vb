@@ -157,6 +157,29 @@ Namespace Guna.UI2.WinForms
             Invalidate()
         End Sub
 
+        ''' <summary>
+        ''' Mono's drop-down calendar draws its day names and days in cells as tall as its font's
+        ''' Height with a LineLimit format, and libgdiplus leaves out a line laid out taller than that,
+        ''' as at most sizes of DejaVu Sans. So the calendar takes the box's font at the first size,
+        ''' from the box's own up, at which a day name fits its cell.
+        ''' </summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            Dim format As New StringFormat(StringFormat.GenericTypographic)
+            format.FormatFlags = format.FormatFlags Or StringFormatFlags.NoWrap
+            Using image As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(image)
+                For size As Single = Font.Size To Font.Size * 2 Step 0.5F
+                    Dim calendar As New Font(Font.FontFamily, size, Font.Style)
+                    Dim fitted, lines As Integer
+                    g.MeasureString("Wed", calendar, New SizeF(1.8F * calendar.Height, calendar.Height), format, fitted, lines)
+                    If lines > 0 Then
+                        CalendarFont = calendar
+                        Exit For
+                    End If
+                Next
+            End Using
+        End Sub
+
         Private _fill As Color = Color.White
 
         Public Property FillColor As Color
