@@ -8,6 +8,9 @@ Public Class Form1
     ''' The form has no border, so this picture box is the only close control.
     ''' </summary>
     Private Sub Guna2CirclePictureBox1_Click(sender As Object, e As EventArgs) Handles Guna2CirclePictureBox1.Click
+        ' Under Mono a message box shown over the login dialog is left to the finalizer, owned by the dialog;
+        ' disposing the dialog first keeps that finalizer from laying out its already finalized text boxes.
+        login.Dispose()
         Application.Exit()
 
     End Sub
