@@ -11,10 +11,10 @@ Public Class Chart
     Sub loadPointsToChart()
         Dim query As String = "SELECT product, SUM(quantity) FROM ordertbl WHERE orderDate LIKE @a + '%' GROUP BY product"
         Dim cmd As New SqlCommand(query, con)
-        Dim selectedDate As String = Guna2DateTimePicker1.Value.ToString()
-        ' The first ten characters of the culture-formatted date are used as a prefix matched
-        ' against orderDate's text, so both must write dates the same way.
-        cmd.Parameters.AddWithValue("@a", selectedDate.Substring(0, 10))
+        ' orderDate is the text of Date.ToString(), which starts with the short date and a space,
+        ' so the chosen day's short date and a space are matched as its prefix.
+        Dim selectedDate As String = Guna2DateTimePicker1.Value.ToShortDateString() & " "
+        cmd.Parameters.AddWithValue("@a", selectedDate)
 
         Dim da As New SqlDataAdapter(cmd)
         Dim dt As New DataTable

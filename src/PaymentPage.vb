@@ -36,14 +36,15 @@ Public Class PaymentPage
                         Throw New Exception("Please Enter Positive Value")
                     End If
                     cmd.Parameters.AddWithValue("@b", showbill.Guna2DataGridView1.SelectedRows(0).Cells(3).Value)
+                    ' The payment row is written first, and the bill is marked paid only once it is
+                    ' there; this runs before the boxes are cleared, because insertpaytbl reads
+                    ' amount_txt and discount_txt.
+                    If Not insertpaytbl() Then Return False
                     con.Open()
                     cmd.ExecuteNonQuery()
                     con.Close()
 
                     MsgBox("successfully Received")
-                    ' Runs before the boxes are cleared, because insertpaytbl reads amount_txt and
-                    ' discount_txt.
-                    insertpaytbl()
                     amount_txt.Clear()
                     discount_txt.Clear()
                     Return True
@@ -56,11 +57,13 @@ Public Class PaymentPage
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
             Return False
         End Try
     End Function
 
-    Sub insertpaytbl()
+    ' Returns True once the payment row is written; an error is shown and returns False.
+    Function insertpaytbl() As Boolean
         Try
             ' DISTINCT over the order join writes one payment row per customer, however many
             ' orders they have. A customer with no orders gets no row.
@@ -73,13 +76,14 @@ Public Class PaymentPage
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
-
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
             con.Close()
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     Private Sub PaymentPage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The bill total is read once at load from cell 6. Cell 3 holds the value matched against
@@ -173,6 +177,7 @@ Public Class PaymentPage
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
 
     End Sub

@@ -16,6 +16,7 @@ Public Class categoryupdatedelete
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            storagebox = update_delete_txtbox.Text
             ' Shown even when no row matched; the affected-row count is ignored.
             MsgBox("Successfully Updated: ")
         Catch ex As Exception
@@ -29,9 +30,9 @@ Public Class categoryupdatedelete
         Try
             Dim query As String = "delete from cattbl where catName = @name"
             Dim cmd As SqlCommand = New SqlCommand(query, con)
-            ' Matches on the current textbox text, not storagebox, so whatever name is in the box
-            ' when Delete is pressed decides which row is removed.
-            cmd.Parameters.AddWithValue("@name", update_delete_txtbox.Text)
+            ' Matches on storagebox, so the category the form opened with (or last renamed to) is
+            ' removed, whatever name is in the box.
+            cmd.Parameters.AddWithValue("@name", storagebox)
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
@@ -59,8 +60,8 @@ Public Class categoryupdatedelete
     End Sub
 
     Private Sub categoryupdatedelete_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Captures the name the form opened with. updateCategory matches on this value, so later
-        ' edits to the textbox only set the new name.
+        ' Captures the name the form opened with. updateCategory and deleteCategory match on this
+        ' value, so edits to the textbox only set the new name; an update stores the new name here.
         storagebox = update_delete_txtbox.Text
 
     End Sub

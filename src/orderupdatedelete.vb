@@ -117,6 +117,7 @@ Public Class orderupdatedelete
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            customerEmail_var = custemail_txt.Text
             manageorder.Addtable()
 
 
@@ -143,6 +144,7 @@ Public Class orderupdatedelete
             con.Open()
             cmd.ExecuteNonQuery()
             con.Close()
+            orderProduct_var = propro_combo.SelectedItem
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -154,7 +156,7 @@ Public Class orderupdatedelete
             Dim sql As String = "delete from customertbl where custEmail = @a "
 
             Dim cmd As New SqlCommand(sql, con)
-            cmd.Parameters.AddWithValue("@a", custemail_txt.Text)
+            cmd.Parameters.AddWithValue("@a", customerEmail_var)
 
             con.Open()
             cmd.ExecuteNonQuery()
@@ -237,7 +239,7 @@ Public Class orderupdatedelete
     End Sub
 
     Private Sub proqty_txt_KeyUp(sender As Object, e As KeyEventArgs) Handles proqty_txt.KeyUp
-        If proqty_txt.Text <> "" Then
+        If IsNumeric(proqty_txt.Text) And proprice_txt.Text <> "" Then
 
 
             ' For example, price 120 and quantity 3 give a total of 360.
@@ -263,9 +265,9 @@ Public Class orderupdatedelete
         Next
     End Sub
     Private Sub orderupdatedelete_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' On first show, the original email and product are saved before any edit. updateCustomer
-        ' and deleteOrder find rows by these old values, so the fields must be filled before the
-        ' form is shown.
+        ' On first show, the original email and product are saved before any edit. updateCustomer,
+        ' deleteCustomer and deleteOrder find rows by these values, which each update then refreshes,
+        ' so the fields must be filled before the form is shown.
         customerEmail_var = custemail_txt.Text
         orderProduct_var = propro_combo.SelectedItem
         loadTableDetail()
@@ -291,11 +293,11 @@ Public Class orderupdatedelete
     End Sub
 
     ''' <summary>
-    ''' Recomputes when a new product's price arrives, so the total follows it. An empty price or
-    ''' quantity clears the total.
+    ''' Recomputes when a new product's price arrives, so the total follows it. An empty price, or a
+    ''' quantity that is not a number, clears the total.
     ''' </summary>
     Private Sub proprice_txt_TextChanged(sender As Object, e As EventArgs) Handles proprice_txt.TextChanged
-        If proqty_txt.Text <> "" And proprice_txt.Text <> "" Then
+        If IsNumeric(proqty_txt.Text) And proprice_txt.Text <> "" Then
 
             prototal_txt.Text = CInt(proprice_txt.Text) * CInt(proqty_txt.Text)
         Else
@@ -314,6 +316,7 @@ Public Class orderupdatedelete
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
 
     End Sub
@@ -329,6 +332,7 @@ Public Class orderupdatedelete
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            con.Close()
         End Try
 
     End Sub
@@ -348,7 +352,7 @@ Public Class orderupdatedelete
             con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            con.Close()
         End Try
     End Sub
 

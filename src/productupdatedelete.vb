@@ -19,8 +19,8 @@ Public Class productupdatedelete
     Sub updateProduct()
         Try
             Dim sqlquery As String
-            ' Rows are matched on the name captured at load, so the name itself can be changed;
-            ' every row with that name is updated.
+            ' Rows are matched on the name captured at load, or set by the last update, so the name
+            ' itself can be changed; every row with that name is updated.
             sqlquery = "update producttbl set proName = @pname, proPrice = @pprice, description = @pdescription where ProName = @name"
 
             ' fazer o command
@@ -35,6 +35,7 @@ Public Class productupdatedelete
             con.Open()
             command.ExecuteNonQuery()
             con.Close()
+            storage = pudName_txt.Text
             reset()
 
             MsgBox("successfully Updated ")
@@ -51,7 +52,7 @@ Public Class productupdatedelete
     Sub deleteProduct()
         Try
             Dim sqlquery As String
-            ' Every row whose name matches the one captured at load is removed.
+            ' Every row whose name matches the one captured at load, or set by an update, is removed.
             sqlquery = "delete from producttbl  where ProName = @name"
 
             ' fazer o command
@@ -96,8 +97,8 @@ Public Class productupdatedelete
     End Sub
 
     Private Sub productupdatedelete_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The name is read once at load, so the caller must fill the fields before showing the
-        ' form; later edits never change which row is targeted.
+        ' The name is read at load, so the caller must fill the fields before showing the form;
+        ' later edits change which row is targeted only once an update has stored them.
         storage = pudName_txt.Text
     End Sub
 End Class

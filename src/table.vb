@@ -66,7 +66,7 @@ Public Class table
                         ' afterward.
                         Dim timeCust As TimeSpan = timeNow - time1
 
-                        tableTime.Text = timeCust.ToString().Substring(0, 7)
+                        tableTime.Text = TimeSpan.FromSeconds(Int(timeCust.TotalSeconds)).ToString()
                         tableTime.ForeColor = Color.White
                         tableTime.Font = New Font("Segoe UI", 10, FontStyle.Bold)
                         tableP.Controls.Add(tableTime)

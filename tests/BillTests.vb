@@ -104,6 +104,7 @@ Public Class BillTests
     <InlineData("400", "Full Amount Not Received")>
     <InlineData("abc", "abc")>
     <InlineData("", "")>
+    <InlineData("1,000", "Conversion failed")>
     Public Sub ARefusedAmountChangesNothingAndALaterFullPaymentStillMarksTheOrders(amount As String, message As String)
         Ui.Run(Sub()
                    Dim tbl As String = Seat("Ann", "ann@x.com", 500)

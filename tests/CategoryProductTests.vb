@@ -53,26 +53,31 @@ Public Class CategoryProductTests
                    Assert.Equal("Coffee", opened)
                    Assert.Equal({"Espresso", "Tea"}, Shown(screen.Guna2DataGridView1))
 
-                   ' Each click opens a dialog of its own that records the name it opened with.
+                   ' Each click opens a dialog of its own that records the name it opened with, and a
+                   ' second update on the same dialog renames the category the first one named.
                    Dialogs.OnNext(Of categoryupdatedelete)(Sub(f)
-                                                               f.update_delete_txtbox.Text = "Green Tea"
-                                                               Dialogs.Answer("Yes")
-                                                               f.Guna2Button1.PerformClick()
+                                                               For Each name In {"Green Tea", "Herbal Tea"}
+                                                                   f.update_delete_txtbox.Text = name
+                                                                   Dialogs.Answer("Yes")
+                                                                   f.Guna2Button1.PerformClick()
+                                                               Next
                                                                f.Close()
                                                            End Sub)
                    ClickRow(screen.Guna2DataGridView1, "Tea")
-                   Assert.Equal({"Espresso", "Green Tea"}, Shown(screen.Guna2DataGridView1))
+                   Assert.Equal({"Espresso", "Herbal Tea"}, Shown(screen.Guna2DataGridView1))
                    Assert.Equal("2", count.Text)
 
+                   ' Delete removes the opened category, whatever name was typed into the box.
                    Dialogs.OnNext(Of categoryupdatedelete)(Sub(f)
+                                                               f.update_delete_txtbox.Text = "Herbal Tea"
                                                                Dialogs.Answer("Yes")
                                                                f.Guna2Button2.PerformClick()
                                                                f.Close()
                                                            End Sub)
                    ClickRow(screen.Guna2DataGridView1, "Espresso")
-                   Assert.Equal({"Green Tea"}, Shown(screen.Guna2DataGridView1))
+                   Assert.Equal({"Herbal Tea"}, Shown(screen.Guna2DataGridView1))
                    Assert.Equal("1", count.Text)
-                   Assert.Equal(1, Db.Scalar("select count(*) from cattbl where catName = @p0", "Green Tea"))
+                   Assert.Equal(1, Db.Scalar("select count(*) from cattbl where catName = @p0", "Herbal Tea"))
                End Sub)
     End Sub
 

@@ -45,6 +45,29 @@ Public Class DashboardTableTests
     End Sub
 
     <Fact>
+    Public Sub ChartShowsTheChosenDaysSalesWhenItsMonthAndDayHaveOneDigit()
+        Ui.Run(Sub()
+                   Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                   Try
+                       Db.LogIn()
+                       ' orderDate is written as manageorder writes it, the text of Date.ToString().
+                       For Each order In {("Latte", 2, New Date(2026, 1, 5, 15, 0, 0)), ("Tea", 1, New Date(2026, 1, 5, 16, 0, 0)), ("Tea", 4, New Date(2026, 1, 15, 15, 0, 0))}
+                           Db.Exec("insert into ordertbl (product, quantity, orderDate) values (@p0, @p1, @p2)", order.Item1, order.Item2, order.Item3.ToString())
+                       Next
+                       MyProject.Forms.Form1.Show()
+                       MyProject.Forms.Form1.db_btn.PerformClick()
+                       MyProject.Forms.dashboard.Chart1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Forms.dashboard.Chart1, {EventArgs.Empty})
+                       Dim chart As Chart = MyProject.Forms.Chart
+                       chart.Guna2DateTimePicker1.Value = New Date(2026, 1, 5)
+                       Assert.Equal("Latte 2, Tea 1", String.Join(", ", chart.Chart1.Series("Product").Points.Select(Function(p) p.AxisLabel & " " & p.YValues(0))))
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TableScreenShowsFreeTablesGreenAndTakenOnesRedWithCustomerAndTime()
         Ui.Run(Sub()
                    Db.LogIn()

@@ -113,6 +113,42 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Public Sub AnOrderChangedTwiceWithoutANewTableAndThenDeletedKeepsToItsOwnCustomer()
+        Ui.Run(Sub()
+                   Dim s As manageorder = Screen()
+                   Take(s, "Ann", "ann@x.com", "T2", "Latte", "2")
+                   Take(s, "Bob", "bob@x.com", "T5", "Tea", "3")
+                   Dim totals As New List(Of String)
+                   Dim updated As New List(Of String)
+                   Dialogs.OnNext(Of orderupdatedelete)(
+                       Sub(f)
+                           f.proqty_txt.Text = "x"
+                           Raise(f.proqty_txt, "KeyUp", New KeyEventArgs(Keys.X))
+                           f.propro_combo.SelectedItem = "Tea"
+                           totals.Add(f.prototal_txt.Text)
+                           f.custemail_txt.Text = "ann2@x.com"
+                           For Each qty In {"2", "5"}
+                               f.proqty_txt.Text = qty
+                               Raise(f.proqty_txt, "KeyUp", New KeyEventArgs(Keys.Enter))
+                               totals.Add(f.prototal_txt.Text)
+                               f.update_btn.PerformClick()
+                               updated.Add(String.Join(" ", Db.Table("select custEmail, product, quantity, totalAmount from ordertbl inner join customertbl on ordertbl.custid = customertbl.custid inner join bill on cid = customertbl.custid where custName = 'Ann'").Rows(0).ItemArray))
+                           Next
+                           f.custemail_txt.Text = "bob@x.com"
+                           f.mo_reset_btn.PerformClick()
+                           f.Close()
+                       End Sub)
+                   Choose(s, 0)
+                   Assert.Equal({"", "100", "250"}, totals)
+                   Assert.DoesNotContain(Dialogs.Messages, Function(m) m.Contains("Conversion"))
+                   Assert.Equal({"ann2@x.com Tea 2 100", "ann2@x.com Tea 5 250"}, updated)
+                   Assert.Equal("bob@x.com", Db.Scalar("select custEmail from customertbl"))
+                   Assert.Equal(1, CInt(Db.Scalar("select count(*) from ordertbl")))
+                   Assert.Equal({0, 1}, {Status("T2"), Status("T5")})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletingOneOfTwoOrdersKeepsTheOtherAndTheLastTakesTheCustomerAndBill()
         Ui.Run(Sub()
                    Dim s As manageorder = Screen()
