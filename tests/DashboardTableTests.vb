@@ -57,7 +57,7 @@ Public Class DashboardTableTests
                        Next
                        MyProject.Forms.Form1.Show()
                        MyProject.Forms.Form1.db_btn.PerformClick()
-                       MyProject.Forms.dashboard.Chart1.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MyProject.Forms.dashboard.Chart1, {EventArgs.Empty})
+                       Ui.Raise(MyProject.Forms.dashboard.Chart1, "Click", EventArgs.Empty)
                        Dim chart As Chart = MyProject.Forms.Chart
                        chart.Guna2DateTimePicker1.Value = New Date(2026, 1, 5)
                        Assert.Equal("Latte 2, Tea 1", String.Join(", ", chart.Chart1.Series("Product").Points.Select(Function(p) p.AxisLabel & " " & p.YValues(0))))

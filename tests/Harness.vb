@@ -187,6 +187,11 @@ Public Module Ui
         Loop
     End Sub
 
+    ''' <summary>Raises a control's event as the user's action would (OnCellClick, OnKeyUp, OnClick).</summary>
+    Public Sub Raise(target As Control, name As String, e As EventArgs)
+        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
     Private Sub DisposeForms()
         Dim forms As Object = Cafe_Management_System.My.MyProject.Forms
         For Each field As FieldInfo In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)

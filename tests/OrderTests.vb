@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Cafe_Management_System.My
 
 <Collection("cafe")>
@@ -21,11 +20,6 @@ Public Class OrderTests
         s.propro_combo.SelectedItem = product
         s.proqty_txt.Text = qty
         s.add_btn.PerformClick()
-    End Sub
-
-    ''' <summary>Raises a control's event as the user's action would (OnCellClick, OnKeyUp, OnClick).</summary>
-    Private Shared Sub Raise(target As Control, name As String, e As EventArgs)
-        target.GetType().GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     Private Shared Sub Choose(s As manageorder, row As Integer)
