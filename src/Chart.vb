@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Public Class Chart
     Dim con As New SqlConnection(My.Settings.cafedbConnectionString)
 
-    Private Sub testchart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Chart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Setting the date fires ValueChanged, which draws the first chart.
         Guna2DateTimePicker1.Value = Date.Today
 
