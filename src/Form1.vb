@@ -263,7 +263,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub signout_btn_Click(sender As Object, e As EventArgs) Handles logout_btn.Click
+    Private Sub logout_btn_Click(sender As Object, e As EventArgs) Handles logout_btn.Click
         If MessageBox.Show("Do you want to logout?", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
             signoutprocedure()
 
