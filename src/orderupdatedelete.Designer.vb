@@ -26,7 +26,7 @@ Partial Class orderupdatedelete
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Guna2CirclePictureBox1 = New Guna.UI2.WinForms.Guna2CirclePictureBox()
         Me.Guna2ShadowPanel3 = New Guna.UI2.WinForms.Guna2ShadowPanel()
-        Me.mo_reset_btn = New Guna.UI2.WinForms.Guna2Button()
+        Me.mo_delete_btn = New Guna.UI2.WinForms.Guna2Button()
         Me.update_btn = New Guna.UI2.WinForms.Guna2Button()
         Me.propro_combo = New Guna.UI2.WinForms.Guna2ComboBox()
         Me.prototal_txt = New Guna.UI2.WinForms.Guna2TextBox()
@@ -91,7 +91,7 @@ Partial Class orderupdatedelete
         'Guna2ShadowPanel3
         '
         Me.Guna2ShadowPanel3.BackColor = System.Drawing.Color.Transparent
-        Me.Guna2ShadowPanel3.Controls.Add(Me.mo_reset_btn)
+        Me.Guna2ShadowPanel3.Controls.Add(Me.mo_delete_btn)
         Me.Guna2ShadowPanel3.Controls.Add(Me.update_btn)
         Me.Guna2ShadowPanel3.Controls.Add(Me.propro_combo)
         Me.Guna2ShadowPanel3.Controls.Add(Me.prototal_txt)
@@ -112,26 +112,26 @@ Partial Class orderupdatedelete
         Me.Guna2ShadowPanel3.Size = New System.Drawing.Size(1428, 289)
         Me.Guna2ShadowPanel3.TabIndex = 4
         '
-        'mo_reset_btn
+        'mo_delete_btn
         '
-        Me.mo_reset_btn.Animated = True
-        Me.mo_reset_btn.BorderRadius = 10
-        Me.mo_reset_btn.DisabledState.BorderColor = System.Drawing.Color.DarkGray
-        Me.mo_reset_btn.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
-        Me.mo_reset_btn.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
-        Me.mo_reset_btn.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
-        Me.mo_reset_btn.FillColor = System.Drawing.Color.FromArgb(CType(CType(34, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(49, Byte), Integer))
-        Me.mo_reset_btn.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.mo_reset_btn.ForeColor = System.Drawing.Color.White
-        Me.mo_reset_btn.Image = My.Resources.Resources.close__1_
-        Me.mo_reset_btn.ImageAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.mo_reset_btn.Location = New System.Drawing.Point(280, 205)
-        Me.mo_reset_btn.Name = "mo_reset_btn"
-        Me.mo_reset_btn.Size = New System.Drawing.Size(157, 58)
-        Me.mo_reset_btn.TabIndex = 1
-        Me.mo_reset_btn.Text = "Delete"
-        Me.mo_reset_btn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
-        Me.mo_reset_btn.UseTransparentBackground = True
+        Me.mo_delete_btn.Animated = True
+        Me.mo_delete_btn.BorderRadius = 10
+        Me.mo_delete_btn.DisabledState.BorderColor = System.Drawing.Color.DarkGray
+        Me.mo_delete_btn.DisabledState.CustomBorderColor = System.Drawing.Color.DarkGray
+        Me.mo_delete_btn.DisabledState.FillColor = System.Drawing.Color.FromArgb(CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(169, Byte), Integer))
+        Me.mo_delete_btn.DisabledState.ForeColor = System.Drawing.Color.FromArgb(CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(141, Byte), Integer))
+        Me.mo_delete_btn.FillColor = System.Drawing.Color.FromArgb(CType(CType(34, Byte), Integer), CType(CType(40, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.mo_delete_btn.Font = New System.Drawing.Font("Segoe UI", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.mo_delete_btn.ForeColor = System.Drawing.Color.White
+        Me.mo_delete_btn.Image = My.Resources.Resources.close__1_
+        Me.mo_delete_btn.ImageAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.mo_delete_btn.Location = New System.Drawing.Point(280, 205)
+        Me.mo_delete_btn.Name = "mo_delete_btn"
+        Me.mo_delete_btn.Size = New System.Drawing.Size(157, 58)
+        Me.mo_delete_btn.TabIndex = 1
+        Me.mo_delete_btn.Text = "Delete"
+        Me.mo_delete_btn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.mo_delete_btn.UseTransparentBackground = True
         '
         'update_btn
         '
@@ -459,7 +459,7 @@ Partial Class orderupdatedelete
     Friend WithEvents Guna2CirclePictureBox1 As Guna.UI2.WinForms.Guna2CirclePictureBox
     Friend WithEvents Label1 As Label
     Friend WithEvents Guna2ShadowPanel3 As Guna.UI2.WinForms.Guna2ShadowPanel
-    Friend WithEvents mo_reset_btn As Guna.UI2.WinForms.Guna2Button
+    Friend WithEvents mo_delete_btn As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents update_btn As Guna.UI2.WinForms.Guna2Button
     Friend WithEvents propro_combo As Guna.UI2.WinForms.Guna2ComboBox
     Friend WithEvents prototal_txt As Guna.UI2.WinForms.Guna2TextBox

@@ -275,7 +275,7 @@ Public Class orderupdatedelete
 
     End Sub
 
-    Private Sub mo_reset_btn_Click(sender As Object, e As EventArgs) Handles mo_reset_btn.Click
+    Private Sub mo_delete_btn_Click(sender As Object, e As EventArgs) Handles mo_delete_btn.Click
 
         ' With several orders, only this product's rows go. With one or none, the customer record
         ' is deleted instead, and the table they sat at is freed first.

@@ -129,7 +129,7 @@ Public Class OrderTests
                                updated.Add(String.Join(" ", Db.Table("select custEmail, product, quantity, totalAmount from ordertbl inner join customertbl on ordertbl.custid = customertbl.custid inner join bill on cid = customertbl.custid where custName = 'Ann'").Rows(0).ItemArray))
                            Next
                            f.custemail_txt.Text = "bob@x.com"
-                           f.mo_reset_btn.PerformClick()
+                           f.mo_delete_btn.PerformClick()
                            f.Close()
                        End Sub)
                    Choose(s, 0)
@@ -155,7 +155,7 @@ Public Class OrderTests
                    Dim bills As New List(Of Object)
                    For Each product In {"Latte", "Tea"}
                        Dialogs.OnNext(Of orderupdatedelete)(Sub(f)
-                                                                 f.mo_reset_btn.PerformClick()
+                                                                 f.mo_delete_btn.PerformClick()
                                                                  f.Close()
                                                              End Sub)
                        Choose(s, 0)
