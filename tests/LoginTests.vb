@@ -12,11 +12,6 @@ Public Class LoginTests
         f.login_btn.PerformClick()
     End Sub
 
-    ''' <summary>A user's click on a control that has no PerformClick.</summary>
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub StartOpensLoginAndTheRightEmailAndCodeLogIn()
         Ui.Run(Sub()
@@ -79,9 +74,9 @@ Public Class LoginTests
         Ui.Run(Sub()
                    Dim f As login = MyProject.Forms.login
                    Assert.NotEqual(ChrW(0), f.code_txtbox.PasswordChar)
-                   Click(f.eye_pic)
+                   Ui.Raise(f.eye_pic, "Click", EventArgs.Empty)
                    Assert.Equal(ChrW(0), f.code_txtbox.PasswordChar)
-                   Click(f.eye_pic)
+                   Ui.Raise(f.eye_pic, "Click", EventArgs.Empty)
                    Assert.NotEqual(ChrW(0), f.code_txtbox.PasswordChar)
                End Sub)
     End Sub
@@ -116,7 +111,7 @@ Public Class LoginTests
                    Dim main As Form1 = MyProject.Forms.Form1
                    main.Show()
                    Dialogs.Answer("Yes")
-                   Dialogs.OnNext(Of login)(Sub(f) Click(f.Guna2CirclePictureBox1))
+                   Dialogs.OnNext(Of login)(Sub(f) Ui.Raise(f.Guna2CirclePictureBox1, "Click", EventArgs.Empty))
                    main.logout_btn.PerformClick()
                    Assert.True(main.Visible)
                    Assert.True(main.login_btn.Visible)
